@@ -1,5 +1,3 @@
-Imports DSO_Wartezeiten
-
 ''' <summary>
 ''' Drives the real frmBasis as the program shows it: one test a job.
 ''' </summary>
