@@ -51,21 +51,21 @@ Public Class frmBasis
 
         'Maximaler Bestand
         Dim iMaxLager As Integer
-        ' On invalid input the field is reset, but this run still computes with iMaxLager = 0.
-        If Not (IsNumeric(txtMaxLager.Text)) Or txtMaxLager.Text.Length = 0 Then
+        If Not (IsNumeric(txtMaxLager.Text)) Or txtMaxLager.Text.Length = 0 OrElse Math.Abs(CDbl(txtMaxLager.Text)) > Integer.MaxValue Then
+            iMaxLager = 1000
             txtMaxLager.Text = "1000"
             lblWarning.Text = "Hinweis!"
             lblWarningT.Text = "Ungültige Eingabe" & vbNewLine & "im Feld Maximaler Lagerbestand!" & vbNewLine & "Text oder leer."
         Else
-            ' The text is converted implicitly; decimals are rounded and values outside the
-            ' Integer range throw.
+            ' The text is converted implicitly; decimals are rounded.
             iMaxLager = txtMaxLager.Text
         End If
 
         'Momentaner Bestand
         Dim iMomLager As Integer
 
-        If Not (IsNumeric(txtMomentLager.Text)) Or txtMomentLager.Text.Length = 0 Then
+        If Not (IsNumeric(txtMomentLager.Text)) Or txtMomentLager.Text.Length = 0 OrElse Math.Abs(CDbl(txtMomentLager.Text)) > Integer.MaxValue Then
+            iMomLager = 10
             txtMomentLager.Text = "10"
             lblWarning.Text = "Hinweis!"
             lblWarningT.Text = "Ungültige Eingabe" & vbNewLine & "im Feld Momentaner Lagerbestand!" & vbNewLine & "Text oder leer."
@@ -76,12 +76,12 @@ Public Class frmBasis
         'Produktion in 12 Stunden
         Dim iProd12 As Integer
 
-        If Not (IsNumeric(txtTwelfHours.Text)) Or txtTwelfHours.Text.Length = 0 Then
+        If Not (IsNumeric(txtTwelfHours.Text)) Or txtTwelfHours.Text.Length = 0 OrElse Math.Abs(CDbl(txtTwelfHours.Text)) > Integer.MaxValue OrElse CInt(txtTwelfHours.Text) = 0 Then
             ' Keeps the hourly rate above zero for the division below.
-            iProd12 = 1 'Verhindert Rechnen in der Formel mit 0
+            iProd12 = 10 'Verhindert Rechnen in der Formel mit 0
             txtTwelfHours.Text = "10"
             lblWarning.Text = "Hinweis!"
-            lblWarningT.Text = "Ungültige Eingabe" & vbNewLine & "im Feld Produktion in 12 Std!" & vbNewLine & "Text oder leer."
+            lblWarningT.Text = "Ungültige Eingabe" & vbNewLine & "im Feld Produktion in 12 Std!" & vbNewLine & "Text, leer oder 0."
         Else
             iProd12 = txtTwelfHours.Text
         End If
@@ -91,7 +91,8 @@ Public Class frmBasis
 
         'Differenz mit Verbrauch, wenn CheckBox gesetzt = True, sonst ohne!
         If chkVerbrauch.Checked = True Then
-            If Not (IsNumeric(txtVerbrauch.Text)) Or txtVerbrauch.Text.Length = 0 Then
+            If Not (IsNumeric(txtVerbrauch.Text)) Or txtVerbrauch.Text.Length = 0 OrElse Math.Abs(CDbl(txtVerbrauch.Text)) > Integer.MaxValue Then
+                iVerbrauch = 100
                 txtVerbrauch.Text = "100"
                 lblWarning.Text = "Hinweis!"
                 lblWarningT.Text = "Ungültige Eingabe" & vbNewLine & "im Feld Tagesverbrauch!" & vbNewLine & "Text oder leer."

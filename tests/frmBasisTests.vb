@@ -45,6 +45,7 @@ Public Class frmBasisTests
     <InlineData("txtMaxLager", "", "1000", "Maximaler Lagerbestand")>
     <InlineData("txtMomentLager", "abc", "10", "Momentaner Lagerbestand")>
     <InlineData("txtTwelfHours", "x", "10", "Produktion in 12 Std")>
+    <InlineData("txtTwelfHours", "0", "10", "Produktion in 12 Std")>
     <InlineData("txtVerbrauch", "", "100", "Tagesverbrauch")>
     Public Sub WrongInput_SetsFieldBackAndNamesIt(field As String, input As String, setBack As String, named As String)
         frm.btnRechnen.PerformClick()
