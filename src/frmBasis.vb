@@ -1,6 +1,6 @@
 Public Class frmBasis
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmBasis_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'Vorbelegung
         txtMaxLager.Text = "1000"
